@@ -136,7 +136,7 @@ Public Class Users
 
                 If lblUsername.Text = "" Then
 
-                    Dim CurrentUser As Torroza.wProfile = wProfile.GetProfile(Request.QueryString("UserName"))
+                    Dim CurrentUser As wProfile = wProfile.GetProfile(Request.QueryString("UserName"))
 
                     lblUsername.Text = CurrentUser.UserName
                     txtEmail.Text = Membership.GetUser(Request.QueryString("UserName")).Email
