@@ -1,0 +1,1 @@
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="DataLayer.aspx.vb" Inherits="Torroza.DataLayer" %>
