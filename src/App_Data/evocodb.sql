@@ -155,8 +155,37 @@ CREATE TABLE dbo.[842245] (
 );
 GO
 
+-- The same for a device whose readings table has the second layout (PwrMeter, RPMAvg, RPMPeak, ...):
+-- its meter reading goes to PM1 and its peak RPM, as turbine frequency (RPM / 5), to PeakFreq.
+-- A device without such a table is left as it is.
+CREATE PROCEDURE dbo.UpdateByHardwareIDType1
+    @HardwareID varchar(50)
+AS
+BEGIN
+    SET NOCOUNT ON;
+    DECLARE @Table nvarchar(260) = QUOTENAME(@HardwareID);
+    IF COL_LENGTH(@Table, N'PwrMeter') IS NULL RETURN 0;
+    DECLARE @sql nvarchar(max) = N'
+        UPDATE dbo.Hardware SET
+            Status1 = (SELECT TOP (1) Status1 FROM dbo.{t} ORDER BY LoggedTime DESC),
+            Status2 = (SELECT TOP (1) Status2 FROM dbo.{t} ORDER BY LoggedTime DESC),
+            Status3 = (SELECT TOP (1) Status3 FROM dbo.{t} ORDER BY LoggedTime DESC),
+            LastUpdate = (SELECT MAX(LoggedTime) FROM dbo.{t}),
+            PowerGen = (SELECT TOP (1) PwrGen FROM dbo.{t} ORDER BY LoggedTime DESC),
+            PM1 = (SELECT TOP (1) PwrMeter FROM dbo.{t} ORDER BY LoggedTime DESC),
+            PeakFreq = (SELECT TOP (1) RPMPeak / 5.0 FROM dbo.{t} ORDER BY LoggedTime DESC),
+            Wind = (SELECT TOP (1) AvgWindSpeed FROM dbo.{t} ORDER BY LoggedTime DESC),
+            FirstReadingDate = (SELECT MIN(LoggedTime) FROM dbo.{t})
+        WHERE HardwareID = @HardwareID AND EXISTS (SELECT * FROM dbo.{t});';
+    SET @sql = REPLACE(@sql, N'{t}', @Table);
+    EXEC sp_executesql @sql, N'@HardwareID varchar(50)', @HardwareID = @HardwareID;
+    RETURN 0;
+END
+GO
+
 -- Copies the newest reading of one device into its Hardware row; FirstReadingDate is its oldest reading.
--- A device without a readings table is left as it is.
+-- A device without a readings table is left as it is; one whose table has the second layout is
+-- handed to UpdateByHardwareIDType1.
 CREATE PROCEDURE dbo.UpdateByHardwareID
     @HardwareID nvarchar(50)
 AS
@@ -164,6 +193,11 @@ BEGIN
     SET NOCOUNT ON;
     DECLARE @Table nvarchar(260) = QUOTENAME(@HardwareID);
     IF OBJECT_ID(@Table, N'U') IS NULL RETURN 0;
+    IF COL_LENGTH(@Table, N'PM1') IS NULL
+    BEGIN
+        IF COL_LENGTH(@Table, N'PwrMeter') IS NOT NULL EXEC dbo.UpdateByHardwareIDType1 @HardwareID = @HardwareID;
+        RETURN 0;
+    END
     DECLARE @Peak sysname = N'TurbinePeakFreq';
     IF COL_LENGTH(@Table, N'TurbinePeakFreq') IS NULL SET @Peak = N'TurbFreq';
     DECLARE @sql nvarchar(max) = N'
@@ -184,51 +218,19 @@ BEGIN
 END
 GO
 
--- The same for a device whose readings table has the second layout (PwrMeter, RPMAvg, RPMPeak, ...):
--- its meter reading goes to PM1 and its peak RPM, as turbine frequency (RPM / 5), to PeakFreq.
-CREATE PROCEDURE dbo.UpdateByHardwareIDType1
-    @HardwareID varchar(50)
-AS
-BEGIN
-    SET NOCOUNT ON;
-    DECLARE @Table nvarchar(260) = QUOTENAME(@HardwareID);
-    IF OBJECT_ID(@Table, N'U') IS NULL RETURN 0;
-    DECLARE @sql nvarchar(max) = N'
-        UPDATE dbo.Hardware SET
-            Status1 = (SELECT TOP (1) Status1 FROM dbo.{t} ORDER BY LoggedTime DESC),
-            Status2 = (SELECT TOP (1) Status2 FROM dbo.{t} ORDER BY LoggedTime DESC),
-            Status3 = (SELECT TOP (1) Status3 FROM dbo.{t} ORDER BY LoggedTime DESC),
-            LastUpdate = (SELECT MAX(LoggedTime) FROM dbo.{t}),
-            PowerGen = (SELECT TOP (1) PwrGen FROM dbo.{t} ORDER BY LoggedTime DESC),
-            PM1 = (SELECT TOP (1) PwrMeter FROM dbo.{t} ORDER BY LoggedTime DESC),
-            PeakFreq = (SELECT TOP (1) RPMPeak / 5.0 FROM dbo.{t} ORDER BY LoggedTime DESC),
-            Wind = (SELECT TOP (1) AvgWindSpeed FROM dbo.{t} ORDER BY LoggedTime DESC),
-            FirstReadingDate = (SELECT MIN(LoggedTime) FROM dbo.{t})
-        WHERE HardwareID = @HardwareID AND EXISTS (SELECT * FROM dbo.{t});';
-    SET @sql = REPLACE(@sql, N'{t}', @Table);
-    EXEC sp_executesql @sql, N'@HardwareID varchar(50)', @HardwareID = @HardwareID;
-    RETURN 0;
-END
-GO
-
--- Updates every device from its readings table, whichever of the two layouts it has.
+-- Updates every device from its readings table.
 CREATE PROCEDURE dbo.UpdateHardware
 AS
 BEGIN
     SET NOCOUNT ON;
     DECLARE @HardwareID nvarchar(50) = N'';
     DECLARE @Next nvarchar(50);
-    DECLARE @Table nvarchar(260);
     WHILE 1 = 1
     BEGIN
         SET @Next = (SELECT MIN(HardwareID) FROM dbo.Hardware WHERE HardwareID > @HardwareID);
         IF @Next IS NULL BREAK;
         SET @HardwareID = @Next;
-        SET @Table = QUOTENAME(@HardwareID);
-        IF COL_LENGTH(@Table, N'PM1') IS NOT NULL
-            EXEC dbo.UpdateByHardwareID @HardwareID = @HardwareID;
-        ELSE IF COL_LENGTH(@Table, N'PwrMeter') IS NOT NULL
-            EXEC dbo.UpdateByHardwareIDType1 @HardwareID = @HardwareID;
+        EXEC dbo.UpdateByHardwareID @HardwareID = @HardwareID;
     END
     RETURN 0;
 END
