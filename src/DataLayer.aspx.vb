@@ -68,12 +68,12 @@ Public Class DataLayer
                 Response1 = Response1.Replace("||", ", ")
                 Response1 = Response1.Replace("|", "")
                 Response.Write(Response1)
-                Response.Write("]" & vbNewLine & "}")
             Catch ex As Exception
                 SQLConnection.Close()
                 SQLConnection.Dispose()
             End Try
         End Using
+        Response.Write("]" & vbNewLine & "}")
         Response.End()
     End Sub
 
