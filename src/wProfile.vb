@@ -22,6 +22,12 @@ Public Class wProfile
         End Set
     End Property
 
+    'the pages change the details in place, which marks nothing as changed, so they are handed back before saving
+    Public Overrides Sub Save()
+        SetPropertyValue("ProfileInfo", ProfileInfo)
+        MyBase.Save()
+    End Sub
+
 End Class
 
 <Serializable()> _

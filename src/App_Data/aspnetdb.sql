@@ -23,6 +23,11 @@ CREATE TABLE IF NOT EXISTS Users (
     FailedPasswordAnswerAttemptWindowStart DATETIME,
     UNIQUE (Username, ApplicationName)
 );
+-- the provider reads a user's password answer as text when it resets the password (Users page), so none stays NULL
+CREATE TRIGGER IF NOT EXISTS UsersPasswordAnswer AFTER INSERT ON Users WHEN NEW.PasswordAnswer IS NULL
+BEGIN
+    UPDATE Users SET PasswordAnswer = '' WHERE pId = NEW.pId;
+END;
 CREATE TABLE IF NOT EXISTS Roles (
     Rolename VARCHAR(255) NOT NULL,
     ApplicationName VARCHAR(255) NOT NULL,
