@@ -403,7 +403,7 @@ Public Class _Default
             gdt = HardwareTableAdapterTMP.GetByCompanyID(CurrentUserDetails.ProfileInfo.CompanyID)
         End If
 
-        GridView1.DataSource = gdt
+        GridView1.DataSource = gdt.DefaultView
         GridView1.DataBind()
 
         Dim TotalsTA As New DataSet1TableAdapters.HardwareTotalsTableAdapter

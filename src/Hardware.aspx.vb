@@ -542,10 +542,10 @@ Public Class Hardware
             GoodHardware = adp.GetGoodHardwareByCompanyID(checkTime, CurrentUserDetails.ProfileInfo.CompanyID)
         End If
 
-        GridView1.DataSource = BadHardware
+        GridView1.DataSource = BadHardware.DefaultView
         GridView1.DataBind()
 
-        GridView2.DataSource = GoodHardware
+        GridView2.DataSource = GoodHardware.DefaultView
         GridView2.DataBind()
 
         Dim adpTotals As New DataSet1TableAdapters.HardwareTotalsTableAdapter
