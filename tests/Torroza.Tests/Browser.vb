@@ -99,9 +99,13 @@ Public Class Browser
         Return Post(fields)
     End Function
 
+    'the HTML inside an element, by its id
+    Public Function Inner(ByVal id As String) As String
+        Return Regex.Match(Html, "<(\w+)[^>]*id=""" & id & """[^>]*>(.*?)</\1>", RegexOptions.Singleline).Groups(2).Value
+    End Function
+
     'the text of an element by its id, tags removed
     Public Function Text(ByVal id As String) As String
-        Dim m As Match = Regex.Match(Html, "<(\w+)[^>]*id=""" & id & """[^>]*>(.*?)</\1>", RegexOptions.Singleline)
-        Return WebUtility.HtmlDecode(Regex.Replace(m.Groups(2).Value, "<[^>]+>", "")).Trim
+        Return WebUtility.HtmlDecode(Regex.Replace(Inner(id), "<[^>]+>", "")).Trim
     End Function
 End Class

@@ -31,6 +31,11 @@ Public Module Database
         End Using
     End Function
 
+    'a new company below company 1; its CompanyID
+    Public Function NewCompany() As String
+        Return CStr(Execute("INSERT INTO Company (CompanyName, ParentCompanyID) VALUES (@p0, 1); SELECT last_insert_rowid()", "Co " & Guid.NewGuid().ToString("N").Substring(0, 8)))
+    End Function
+
     'a new turbine of the company with its own readings table (the layout of device 842245, or the given one)
     Public Function NewDevice(ByVal company As Integer, Optional ByVal name As String = "", Optional ByVal layout As String = Nothing) As String
         Dim id As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 9)

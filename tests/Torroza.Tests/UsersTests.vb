@@ -15,10 +15,6 @@ Public Class UsersTests
         Return name
     End Function
 
-    Private Shared Function NewCompany() As String
-        Return CStr(Database.Execute("INSERT INTO Company (CompanyName, ParentCompanyID) VALUES (@p0, 1); SELECT last_insert_rowid()", NewName("Co ")))
-    End Function
-
     <Fact>
     Public Sub AdministratorAddsUserWhoSignsInAndSeesTheirProfile()
         Dim administrator As String = AddUser(Browser.SignedIn("admin", "Torroza1"), "Administrator", "1")
