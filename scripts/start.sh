@@ -38,6 +38,7 @@ dotnet "$root/stubs/SqlServer/bin/SqlServer.dll" --port $sql_port --database "$r
 echo $! > "$run/sqlserver.pid"
 moto_server -p $moto_port > "$run/moto.log" 2>&1 &
 echo $! > "$run/moto.pid"
+ulimit -n 65536 2>/dev/null || true
 PATH="$root/stubs:$PATH" MONO_IOMAP=all fastcgi-mono-server4 /applications=/:"$root/src" /socket=tcp:127.0.0.1:$fcgi_port > "$run/fastcgi.log" 2>&1 &
 echo $! > "$run/fastcgi.pid"
 
