@@ -87,7 +87,7 @@ Public Class Browser
 
     'the posted name of the page's field whose id ends with the given one (Mono names naming containers ctl01, ctl02 ...)
     Public Function Field(ByVal id As String) As String
-        Return Regex.Match(Html, "name=""([^""]*\$" & Regex.Escape(id) & ")""").Groups(1).Value
+        Return Regex.Match(Html, "name=""((?:[^""]*\$)?" & Regex.Escape(id) & ")""").Groups(1).Value
     End Function
 
     'posts the form with the fields named by their ids

@@ -16,6 +16,7 @@ Public Class ElasticIPTests
     <Fact>
     Public Sub PageAssociatesConfiguredAddressWithThisInstance()
         If Not Ask("Action=DescribeAddresses").Contains("<publicIp>" & Address & "<") Then Ask("Action=AllocateAddress&Domain=vpc&Address=" & Address)
+        Ask("Action=DisassociateAddress&PublicIp=" & Address)
         Dim instance As String = Regex.Match(Ask("Action=RunInstances&ImageId=ami-12c6146b&MinCount=1&MaxCount=1"), "<instanceId>([^<]+)").Groups(1).Value
         Assert.NotEqual("", instance)
 
