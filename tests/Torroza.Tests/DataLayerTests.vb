@@ -52,10 +52,9 @@ Public Class DataLayerTests
 
     <Fact>
     Public Sub TurbineFrequencyIsShownAsRpm()
-        Dim b As New Browser
-        Dim json As String = b.Open("/DataLayer.aspx?" & Range(Device(), "TurbFreq", "MAX", 72))
-        Assert.Contains("""label"": ""  TurbRPM""", json)
-        Assert.Equal({100.0, 60.0}, Series(Range(Device(), "TurbFreq", "MAX", 72)).Select(Function(p) p.Item2))
+        Dim query As String = Range(Device(), "TurbFreq", "MAX", 72)
+        Assert.Contains("""label"": ""  TurbRPM""", New Browser().Open("/DataLayer.aspx?" & query))
+        Assert.Equal({100.0, 60.0}, Series(query).Select(Function(p) p.Item2))
     End Sub
 
     <Fact>
