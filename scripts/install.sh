@@ -2,7 +2,7 @@
 # Installs what this machine lacks to build, serve and test the site (Debian packages); safe to run again.
 set -e
 need=""
-for p in mono-complete mono-fastcgi-server4 nginx-light sqlite3; do
+for p in mono-complete mono-fastcgi-server4 nginx-light sqlite3 curl; do
     dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then

@@ -8,6 +8,7 @@ site_port=${SITE_PORT:-8080}
 fcgi_port=${FCGI_PORT:-9000}
 sql_port=14330   # Web.config: evocodbConnectionString
 moto_port=5000   # Web.config: EC2ServiceURL
+meta_port=5001   # Web.config: InstanceMetadataURL
 mkdir -p "$run"
 for f in "$run"/*.pid; do [ -e "$f" ] && kill "$(cat "$f")" 2>/dev/null || true; rm -f "$f"; done
 sleep 1
@@ -38,6 +39,14 @@ dotnet "$root/stubs/SqlServer/bin/SqlServer.dll" --port $sql_port --database "$r
 echo $! > "$run/sqlserver.pid"
 moto_server -p $moto_port > "$run/moto.log" 2>&1 &
 echo $! > "$run/moto.pid"
+
+# EC2 for the Elastic IP page: moto gets the configured address and a running instance, whose id nginx answers
+# at InstanceMetadataURL (below)
+setting() { grep -o "key=\"$1\" value=\"[^\"]*\"" "$root/src/Web.config" | cut -d'"' -f4; }
+ec2() { curl -s http://127.0.0.1:$moto_port/ -H "Authorization: AWS4-HMAC-SHA256 Credential=$(setting AWSAccessKey)/20260101/$(setting EC2Region)/ec2/aws4_request, SignedHeaders=host, Signature=0" -d "$1&Version=2016-11-15"; }
+wait_port $moto_port
+ec2 "Action=AllocateAddress&Domain=vpc&Address=$(setting ElasticIP)" > /dev/null
+instance=$(ec2 "Action=RunInstances&ImageId=ami-12c6146b&MinCount=1&MaxCount=1" | grep -o '<instanceId>[^<]*' | head -1 | cut -d'>' -f2)
 ulimit -n 65536 2>/dev/null || true
 PATH="$root/stubs:$PATH" MONO_IOMAP=all fastcgi-mono-server4 /applications=/:"$root/src" /socket=tcp:127.0.0.1:$fcgi_port > "$run/fastcgi.log" 2>&1 &
 echo $! > "$run/fastcgi.pid"
@@ -65,8 +74,12 @@ http {
             fastcgi_pass 127.0.0.1:$fcgi_port;
         }
     }
+    server {
+        listen 127.0.0.1:$meta_port;
+        location = /latest/meta-data/instance-id { return 200 "$instance"; }
+    }
 }
 CONF
 nginx -c "$run/nginx.conf"
-wait_port $sql_port; wait_port $moto_port; wait_port $fcgi_port; wait_port $site_port
+wait_port $sql_port; wait_port $fcgi_port; wait_port $site_port
 echo "http://localhost:$site_port/"
