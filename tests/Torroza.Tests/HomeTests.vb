@@ -63,4 +63,14 @@ Public Class HomeTests
         Assert.Contains("Total Turbines: 3", b.Html)
     End Sub
 
+    'the master's menu must not call a script that Mono doesn't serve (Sys.WebForms.Menu): the error would stop the
+    'startup script before the Timer that refreshes the grid is created
+    <Fact>
+    Public Sub HomeStartsItsTimerWithoutTheUnservedMenuScript()
+        Dim b As Browser = Browser.SignedIn("admin", "Torroza1")
+        b.Open("/")
+        Assert.DoesNotContain("Sys.WebForms.Menu", b.Html)
+        Assert.Contains("$create(Sys.UI._Timer", b.Html)
+    End Sub
+
 End Class
