@@ -79,7 +79,7 @@ Public Class _Default
 
                         Dim mm2 As New Marker
 
-                        If row.Cells(14).Text.Replace("&nbsp;", " ").Replace(" ", "") = "" Then
+                        If row.Cells(14).Text.Replace("&nbsp;", " ").Replace(" ", "") <> "" Then
                             mm2.Address = row.Cells(14).Text.Replace("&nbsp;", " ")
                         Else
                             mm2.Address = row.Cells(9).Text.Replace("&nbsp;", " ") & ", " & row.Cells(10).Text.Replace("&nbsp;", " ") & ", " & row.Cells(11).Text.Replace("&nbsp;", " ") & ", " & row.Cells(12).Text.Replace("&nbsp;", " ") & ", " & row.Cells(13).Text.Replace("&nbsp;", " ") & ", " & row.Cells(14).Text.Replace("&nbsp;", " ")
@@ -403,6 +403,8 @@ Public Class _Default
             gdt = HardwareTableAdapterTMP.GetByCompanyID(CurrentUserDetails.ProfileInfo.CompanyID)
         End If
 
+        'the grids' binding adds the markers again
+        GoogleMap1.Markers.Clear()
         GridView1.DataSource = gdt.DefaultView
         GridView1.DataBind()
 

@@ -8,6 +8,7 @@ Public Class Device
     Dim MinutesCheck As Integer = -15
 
     Dim CurrentUserDetails As wProfile
+    Dim HardwareTable As New DataSet1.HardwareDataTable
     Private Sub Page_PreInit(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PreInit
         Page.MasterPageFile = Functions.SetMaster(Request.ServerVariables("HTTP_HOST").ToLower())
     End Sub
@@ -26,7 +27,6 @@ Public Class Device
         Dim TimeCheck = timenow.AddMinutes(MinutesCheck)
         CurrentUserDetails = wProfile.GetProfile(HttpContext.Current.User.Identity.Name)
         Dim HardwareAdapter As New DataSet1TableAdapters.HardwareTableAdapter
-        Dim HardwareTable As New DataSet1.HardwareDataTable
         HardwareAdapter.UpdateByHardwareID(txtHardwareID.Value)
         If HttpContext.Current.User.IsInRole("Superuser") Then
             HardwareTable = HardwareAdapter.GetByHardwareID(Request.QueryString("HardwareID"))
@@ -108,8 +108,11 @@ Public Class Device
             Dim NotesTable As DataSet1.HardwareNotesDataTable = New DataSet1.HardwareNotesDataTable
             NotesTable = adapter.GetByNoteID(Request.QueryString("NoteID"))
             For Each note As DataSet1.HardwareNotesRow In NotesTable
-                lblNoteSubject.Text = HttpUtility.HtmlEncode(note.Subject)
-                lblNoteDetails.Text = HttpUtility.HtmlEncode(note.Details).Replace(Environment.NewLine, "<br />")
+                'only a note of the device shown, which the user may see
+                If HardwareTable.FindByHardwareID(note.HardwareID) IsNot Nothing Then
+                    lblNoteSubject.Text = HttpUtility.HtmlEncode(note.Subject)
+                    lblNoteDetails.Text = HttpUtility.HtmlEncode(note.Details).Replace(Environment.NewLine, "<br />")
+                End If
             Next
             pnlViewNote.Visible = True
         End If
@@ -201,7 +204,9 @@ Public Class Device
     End Sub
     Protected Sub btnAddNote_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddNote.Click
         Dim DA As New DataSet1TableAdapters.HardwareNotesTableAdapter
-        DA.Insert(txtHardwareID.Value, DateTime.Now, txtSubject.Text, txtDetails.Text)
+        If HardwareTable.FindByHardwareID(txtHardwareID.Value) IsNot Nothing Then
+            DA.Insert(txtHardwareID.Value, DateTime.Now, txtSubject.Text, txtDetails.Text)
+        End If
 
         Response.Redirect("/Device.aspx?HardwareID=" & txtHardwareID.Value & "#tabs-3")
     End Sub

@@ -56,7 +56,7 @@ Public Class Hardware
                     If row.Cells(9).Text = "&nbsp;" And row.Cells(10).Text = "&nbsp;" And row.Cells(11).Text = "&nbsp;" And row.Cells(12).Text = "&nbsp;" And row.Cells(13).Text = "&nbsp;" Then
                     Else
                         Dim mrkGPS As New Marker
-                        If row.Cells(14).Text.Replace("&nbsp;", " ").Replace(" ", "") = "" Then
+                        If row.Cells(14).Text.Replace("&nbsp;", " ").Replace(" ", "") <> "" Then
                             mrkGPS.Address = row.Cells(14).Text.Replace("&nbsp;", " ")
                         Else
                             mrkGPS.Address = row.Cells(9).Text.Replace("&nbsp;", " ") & ", " & row.Cells(10).Text.Replace("&nbsp;", " ") & ", " & row.Cells(11).Text.Replace("&nbsp;", " ") & ", " & row.Cells(12).Text.Replace("&nbsp;", " ") & ", " & row.Cells(13).Text.Replace("&nbsp;", " ") & ", " & row.Cells(14).Text.Replace("&nbsp;", " ")
@@ -284,7 +284,7 @@ Public Class Hardware
                     If row.Cells(9).Text = "&nbsp;" And row.Cells(10).Text = "&nbsp;" And row.Cells(11).Text = "&nbsp;" And row.Cells(12).Text = "&nbsp;" And row.Cells(13).Text = "&nbsp;" And row.Cells(14).Text = "&nbsp;" Then
                     Else
                         Dim mrkGPS As New Marker
-                        If row.Cells(14).Text.Replace("&nbsp;", " ").Replace(" ", "") = "" Then
+                        If row.Cells(14).Text.Replace("&nbsp;", " ").Replace(" ", "") <> "" Then
                             mrkGPS.Address = row.Cells(14).Text.Replace("&nbsp;", " ")
                         Else
                             mrkGPS.Address = row.Cells(9).Text.Replace("&nbsp;", " ") & ", " & row.Cells(10).Text.Replace("&nbsp;", " ") & ", " & row.Cells(11).Text.Replace("&nbsp;", " ") & ", " & row.Cells(12).Text.Replace("&nbsp;", " ") & ", " & row.Cells(13).Text.Replace("&nbsp;", " ") & ", " & row.Cells(14).Text.Replace("&nbsp;", " ")
@@ -542,6 +542,8 @@ Public Class Hardware
             GoodHardware = adp.GetGoodHardwareByCompanyID(checkTime, CurrentUserDetails.ProfileInfo.CompanyID)
         End If
 
+        'the grids' binding adds the markers again
+        GoogleMap1.Markers.Clear()
         GridView1.DataSource = BadHardware.DefaultView
         GridView1.DataBind()
 

@@ -24,7 +24,12 @@ Public Class Profile
                 drpRoles.Items.Add("User")
             End If
 
-            drpRoles.SelectedValue = Roles.GetRolesForUser(userProfile.UserName)(0).ToString
+            Dim UserRoles() As String = Roles.GetRolesForUser(userProfile.UserName)
+            If UserRoles.Length > 0 Then
+                'a role that the list above leaves out is shown as well
+                If drpRoles.Items.FindByValue(UserRoles(0)) Is Nothing Then drpRoles.Items.Add(UserRoles(0))
+                drpRoles.SelectedValue = UserRoles(0)
+            End If
             drpSalutation.SelectedValue = userProfile.ProfileInfo.Salutation
 
         Catch ex As Exception

@@ -26,6 +26,18 @@ Public Class RawData1
             Response.Redirect("/Account/Login.aspx")
         End If
 
+        'only a device that the user may see
+        Dim HardwareAdapter As New DataSet1TableAdapters.HardwareTableAdapter
+        Dim HardwareTable As New DataSet1.HardwareDataTable
+        If HttpContext.Current.User.IsInRole("Superuser") Then
+            HardwareTable = HardwareAdapter.GetByHardwareID(Request.QueryString("HardwareID"))
+        Else
+            HardwareTable = HardwareAdapter.GetByHardwareIDCompanyID(Request.QueryString("HardwareID"), wProfile.GetProfile(HttpContext.Current.User.Identity.Name).ProfileInfo.CompanyID)
+        End If
+        If HardwareTable.FindByHardwareID(Request.QueryString("HardwareID")) Is Nothing Then
+            Response.Redirect("/Hardware.aspx")
+        End If
+
         If Me.Startdate.SelectedDate = New Date Then
             Me.Startdate.SelectedDate = DateTime.Now.AddHours(-1).Date
             Me.StartTime.Hour = DateTime.Now.AddHours(-1).Hour
@@ -64,8 +76,11 @@ Public Class RawData1
         dbConn.Open()
         Dim da As New SqlDataAdapter(dbCommand)
         Dim table As New DataTable
-        da.Fill(table)
-        dbConn.Close()
+        Try
+            da.Fill(table)
+        Finally
+            dbConn.Close()
+        End Try
         da.Dispose()
 
         ExportCSV(table, Request.QueryString("HardwareID") & " - " & Me.Startdate.SelectedDate.ToString("yyyyMMdd") & "-" & Me.StartTime.Hour.ToString.PadLeft(2, "0") & "-" & Me.StartTime.Minute.ToString.PadLeft(2, "0") & " - " & Me.EndDate.SelectedDate.ToString("yyyyMMdd") & "-" & Me.EndTime.Hour.ToString.PadLeft(2, "0") & "-" & Me.EndTime.Minute.ToString.PadLeft(2, "0"))
@@ -76,7 +91,7 @@ Public Class RawData1
 
         context.Response.Clear()
         context.Response.ContentType = "text/csv"
-        context.Response.AddHeader("Content-Disposition", "attachment; filename=" & fileName & ".csv")
+        context.Response.AddHeader("Content-Disposition", "attachment; filename=""" & fileName & ".csv""")
 
         For i As Integer = 0 To data.Columns.Count - 1
             If i > 0 Then context.Response.Write(",")
@@ -87,7 +102,9 @@ Public Class RawData1
         For Each row As DataRow In data.Rows
             For i As Integer = 0 To data.Columns.Count - 1
                 If i > 0 Then context.Response.Write(",")
-                context.Response.Write(row(i).ToString())
+                Dim value As String = row(i).ToString()
+                If value.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then value = """" & value.Replace("""", """""") & """"
+                context.Response.Write(value)
             Next
             context.Response.Write(Environment.NewLine)
         Next

@@ -51,8 +51,8 @@ Public Class Users
 
                 Dim SiteItem As New ListItem(my_row.CompanyName, my_row.CompanyID)
                 drpCompany.Items.Add(SiteItem)
-                drpFilterCompany.Items.Add(SiteItem)
-                drpAddCompany.Items.Add(SiteItem)
+                drpFilterCompany.Items.Add(New ListItem(my_row.CompanyName, my_row.CompanyID))
+                drpAddCompany.Items.Add(New ListItem(my_row.CompanyName, my_row.CompanyID))
 
             Next
 
@@ -72,7 +72,7 @@ Public Class Users
 
                 If profile.ProfileInfo.CompanyID = drpFilterCompany.SelectedValue Then
 
-                    lblUsers.Text = lblUsers.Text & "<a href=""Users.aspx?UserName=" & UserRow.UserName & """>" & UserRow.UserName & "</a><br />"
+                    lblUsers.Text = lblUsers.Text & "<a href=""Users.aspx?UserName=" & HttpUtility.UrlEncode(UserRow.UserName) & """>" & HttpUtility.HtmlEncode(UserRow.UserName) & "</a><br />"
 
                 End If
 
@@ -81,7 +81,7 @@ Public Class Users
 
                     If profile.ProfileInfo.CompanyID = option_item.Value Then
 
-                        lblUsers.Text = lblUsers.Text & "<a href=""Users.aspx?UserName=" & UserRow.UserName & """>" & UserRow.UserName & "</a><br />"
+                        lblUsers.Text = lblUsers.Text & "<a href=""Users.aspx?UserName=" & HttpUtility.UrlEncode(UserRow.UserName) & """>" & HttpUtility.HtmlEncode(UserRow.UserName) & "</a><br />"
 
                     End If
 
@@ -91,31 +91,35 @@ Public Class Users
         Next
 
 
-        If HttpContext.Current.User.IsInRole("Superuser") Then
+        If drpRoles.Items.Count = 0 Then
 
-            drpRoles.Items.Add("Superuser")
-            drpAddRoles.Items.Add("Superuser")
+            If HttpContext.Current.User.IsInRole("Superuser") Then
 
-        End If
+                drpRoles.Items.Add("Superuser")
+                drpAddRoles.Items.Add("Superuser")
 
-        If HttpContext.Current.User.IsInRole("Administrator") Or HttpContext.Current.User.IsInRole("Superuser") Then
+            End If
 
-            drpRoles.Items.Add("Administrator")
-            drpRoles.Items.Add("Field Engineer")
-            drpRoles.Items.Add("Engineer Team")
-            drpRoles.Items.Add("Reseller")
-            drpRoles.Items.Add("User")
+            If HttpContext.Current.User.IsInRole("Administrator") Or HttpContext.Current.User.IsInRole("Superuser") Then
 
-            drpAddRoles.Items.Add("Administrator")
-            drpAddRoles.Items.Add("Field Engineer")
-            drpAddRoles.Items.Add("Engineer Team")
-            drpAddRoles.Items.Add("Reseller")
-            drpAddRoles.Items.Add("User")
+                drpRoles.Items.Add("Administrator")
+                drpRoles.Items.Add("Field Engineer")
+                drpRoles.Items.Add("Engineer Team")
+                drpRoles.Items.Add("Reseller")
+                drpRoles.Items.Add("User")
 
-        Else
+                drpAddRoles.Items.Add("Administrator")
+                drpAddRoles.Items.Add("Field Engineer")
+                drpAddRoles.Items.Add("Engineer Team")
+                drpAddRoles.Items.Add("Reseller")
+                drpAddRoles.Items.Add("User")
 
-            drpRoles.Items.Add("User")
-            drpAddRoles.Items.Add("User")
+            Else
+
+                drpRoles.Items.Add("User")
+                drpAddRoles.Items.Add("User")
+
+            End If
 
         End If
 
@@ -138,6 +142,11 @@ Public Class Users
 
                     Dim CurrentUser As wProfile = wProfile.GetProfile(Request.QueryString("UserName"))
 
+                    'only a user of the companies listed
+                    If drpCompany.Items.FindByValue(CurrentUser.ProfileInfo.CompanyID) Is Nothing Then
+                        Response.Redirect("Users.aspx")
+                    End If
+
                     lblUsername.Text = CurrentUser.UserName
                     txtEmail.Text = Membership.GetUser(Request.QueryString("UserName")).Email
                     Membership.GetUser(Request.QueryString("UserName")).UnlockUser()
@@ -146,7 +155,7 @@ Public Class Users
                     txtMobile.Text = CurrentUser.ProfileInfo.Mobile
                     txtPhone.Text = CurrentUser.ProfileInfo.Telephone
 
-                    If Roles.GetRolesForUser(CurrentUser.UserName)(0).ToString = "Superuser" And HttpContext.Current.User.IsInRole("Superuser") = False Then
+                    If Roles.IsUserInRole(CurrentUser.UserName, "Superuser") And HttpContext.Current.User.IsInRole("Superuser") = False Then
 
                         drpRoles.SelectedValue = "Administrator"
 
@@ -202,7 +211,10 @@ Public Class Users
         Dim UserCollection As MembershipUserCollection = Membership.FindUsersByName("%" & txtSearchUsers.Text & "%")
         For Each UserRow As MembershipUser In UserCollection
 
-            lblUsers.Text = lblUsers.Text & "<a href=""Users.aspx?UserName=" & UserRow.UserName & """>" & UserRow.UserName & "</a><br />"
+            'only users of the companies listed
+            If drpCompany.Items.FindByValue(wProfile.GetProfile(UserRow.UserName).ProfileInfo.CompanyID) IsNot Nothing Then
+                lblUsers.Text = lblUsers.Text & "<a href=""Users.aspx?UserName=" & HttpUtility.UrlEncode(UserRow.UserName) & """>" & HttpUtility.HtmlEncode(UserRow.UserName) & "</a><br />"
+            End If
 
         Next
 
@@ -295,6 +307,11 @@ Public Class Users
 
         If txtNewPassword.Text = "" Then
 
+        ElseIf txtNewPassword.Text.Length < Membership.MinRequiredPasswordLength Then
+
+            lblErrors.Text = lblErrors.Text & "Password must be at least " & Membership.MinRequiredPasswordLength & " characters.<br />"
+            ValidEntry = False
+
         ElseIf txtNewPassword.Text = txtConfirmNewPassword.Text Then
 
         Else
@@ -338,6 +355,8 @@ Public Class Users
 
                 Catch ex As Exception
 
+                    lblErrors.Text = lblErrors.Text & "Company could not be added.<br />"
+                    Exit Sub
 
                 End Try
 
@@ -366,7 +385,7 @@ Public Class Users
             CurrentProfile.Save()
 
 
-            If Roles.GetRolesForUser(lblUsername.Text)(0).ToString = "Superuser" Then
+            If Roles.IsUserInRole(lblUsername.Text, "Superuser") Then
 
             Else
 
@@ -546,6 +565,8 @@ Public Class Users
 
                 Catch ex As Exception
 
+                    lblAddErrors.Text = lblAddErrors.Text & "Company could not be added.<br />"
+                    Exit Sub
 
                 End Try
 

@@ -31,9 +31,9 @@ Public Module Database
         End Using
     End Function
 
-    'a new company below company 1; its CompanyID
-    Public Function NewCompany() As String
-        Return CStr(Execute("INSERT INTO Company (CompanyName, ParentCompanyID) VALUES (@p0, 1); SELECT last_insert_rowid()", "Co " & Guid.NewGuid().ToString("N").Substring(0, 8)))
+    'a new company below company 1 (or the given parent, 0 for none); its CompanyID
+    Public Function NewCompany(Optional ByVal parent As Integer = 1) As String
+        Return CStr(Execute("INSERT INTO Company (CompanyName, ParentCompanyID) VALUES (@p0, @p1); SELECT last_insert_rowid()", "Co " & Guid.NewGuid().ToString("N").Substring(0, 8), parent))
     End Function
 
     'a new turbine of the company with its own readings table (the layout of device 842245, or the given one)

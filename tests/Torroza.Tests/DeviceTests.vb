@@ -57,6 +57,21 @@ Public Class DeviceTests
         Assert.Equal("Blade 2 chipped.<br />Replace in May.", b.Inner("ctl00_MainContent_lblNoteDetails").Replace(vbCr, ""))
     End Sub
 
+    'an administrator sees a note only with its own device, and adds none to a device their company no longer has
+    <Fact>
+    Public Sub NotesStayWithTheirCompanysDevice()
+        Dim super As Browser = Browser.SignedIn("admin", "Torroza1")
+        Dim outside As String = NewDevice(CInt(NewCompany(0)))
+        Dim note As Object = Database.Execute("INSERT INTO HardwareNotes (HardwareID, NoteDate, Subject, Details) VALUES (@p0, @p1, 'Gearbox', 'Oil leak'); SELECT last_insert_rowid()", outside, Date.Now)
+        Dim own As String = Turbine(0, 0, 0)
+        Dim b As Browser = Browser.SignedIn(UsersTests.AddUser(super, "Administrator", "1"), "secret1")
+        b.Open("/Device.aspx?HardwareID=" & own & "&NoteID=" & CStr(note))
+        Assert.Equal("", b.Text("ctl00_MainContent_lblNoteSubject"))
+        Database.Execute("DELETE FROM HardwareAccess WHERE HardwareID = @p0", own)
+        b.Submit("txtSubject", "Blade check", "txtDetails", "Blade 2 chipped.", "btnAddNote", "Add Note")
+        Assert.Equal(0L, CLng(Database.Execute("SELECT COUNT(*) FROM HardwareNotes WHERE HardwareID = @p0", own)))
+    End Sub
+
     Private Shared Function DateParams(ByVal b As Browser) As String
         Return WebUtility.HtmlDecode(Regex.Match(b.Html, "id=""ctl00_MainContent_txtDateParams""[^>]*value=""([^""]*)""").Groups(1).Value)
     End Function

@@ -63,6 +63,26 @@ Public Class HomeTests
         Assert.Contains("Total Turbines: 3", b.Html)
     End Sub
 
+    'a turbine with an address but no postcode is put on the map at its address (Home, and both grids of the overview)
+    <Fact>
+    Public Sub MapPlacesTurbinesWithoutPostcodeAtTheirAddress()
+        Dim company As String = NewCompany()
+        Dim running As String = NewDevice(CInt(company)), stale As String = NewDevice(CInt(company))
+        AddReading(running, Date.Now.AddMinutes(-1), "PM1", 1000, "Status1", 0, "Status2", 0, "Status3", 0)
+        AddReading(stale, Date.Now.AddHours(-1), "PM1", 1000, "Status1", 0, "Status2", 0, "Status3", 0)
+        Database.Execute("UPDATE Hardware SET Address1 = 'Hill Farm', Town = 'Ayr' WHERE CompanyID = @p0", CInt(company))
+        Dim b As Browser = Browser.SignedIn(UsersTests.AddUser(Browser.SignedIn("admin", "Torroza1"), "User", company), "secret1")
+        For Each page In {"/", "/Hardware.aspx"}
+            b.Open(page)
+            b.Post(New Dictionary(Of String, String), "ctl00$MainContent$lnkShowMap")
+            Dim addresses As MatchCollection = Regex.Matches(b.Html, "<span class=""map-address"">(.*?)</span>")
+            Assert.Equal(2, addresses.Count)
+            For Each address As Match In addresses
+                Assert.StartsWith("Hill Farm, ", address.Groups(1).Value)
+            Next
+        Next
+    End Sub
+
     'the master's menu must not call a script that Mono doesn't serve (Sys.WebForms.Menu): the error would stop the
     'startup script before the Timer that refreshes the grid is created
     <Fact>

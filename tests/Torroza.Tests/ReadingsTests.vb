@@ -34,6 +34,21 @@ Public Class ReadingsTests
         ListsAndExports("/RawData1.aspx", Hourly(SecondLayout), "LoggedTime,Time,PwrGen,PwrMeter,AvgWindSpeed,RPMAvg")
     End Sub
 
+    'a user lists the readings of their company's devices only, on both pages
+    <Fact>
+    Public Sub UserSeesOnlyTheirCompanysReadings()
+        Dim company As String = NewCompany()
+        Dim b As Browser = Browser.SignedIn(UsersTests.AddUser(Browser.SignedIn("admin", "Torroza1"), "User", company), "secret1")
+        For Each page In {Tuple.Create("/RawData.aspx", CStr(Nothing)), Tuple.Create("/RawData1.aspx", SecondLayout)}
+            b.Open(page.Item1 & "?HardwareID=" & Hourly(page.Item2))
+            Assert.DoesNotContain("12/01/2026 06:00:00", b.Inner("GridView1"))
+            Dim own As String = NewDevice(CInt(company), layout:=page.Item2)
+            AddReading(own, New Date(2026, 12, 1, 6, 0, 0), "PwrGen", 6)
+            b.Open(page.Item1 & "?HardwareID=" & own)
+            Assert.Contains("12/01/2026 06:00:00", b.Inner("GridView1"))
+        Next
+    End Sub
+
     <Fact>
     Public Sub VisitorIsSentToSignIn()
         Dim b As New Browser

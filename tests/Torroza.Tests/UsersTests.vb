@@ -27,6 +27,12 @@ Public Class UsersTests
         Assert.Contains("value=""" & name & "@example.com""", b.Html)
         Assert.Matches("<option selected=""selected"" value=""Dr"">", b.Html)
         Assert.Matches("<option selected=""selected"" value=""User"">", b.Html)
+
+        'a role that isn't offered to the user's own kind is still shown, and so is the salutation after it
+        Dim engineer As Browser = Browser.SignedIn(AddUser(Browser.SignedIn("admin", "Torroza1"), "Field Engineer", "1"), "secret1")
+        engineer.Open("/Profile.aspx")
+        Assert.Matches("<option selected=""selected"" value=""Field Engineer"">", engineer.Html)
+        Assert.Matches("<option selected=""selected"" value=""Dr"">", engineer.Html)
     End Sub
 
     <Fact>
@@ -74,6 +80,45 @@ Public Class UsersTests
         Assert.Matches("<option selected=""selected"" value=""Field Engineer"">", admin.Html)
         Assert.Matches("<option selected=""selected"" value=""" & company & """>", admin.Html)
         Browser.SignedIn(name, "newpass1")
+    End Sub
+
+    'a new password the provider refuses leaves the old one; a user without a role (registered) gets the chosen one
+    <Fact>
+    Public Sub EditingKeepsThePasswordItCannotSetAndGivesARole()
+        Dim admin As Browser = Browser.SignedIn("admin", "Torroza1")
+        Dim name As String = AddUser(admin, "User", "1")
+        admin.Open("/Admin/Users.aspx?UserName=" & name)
+        admin.Submit("txtNewPassword", "abc", "txtConfirmNewPassword", "abc", "btnUpdate", "Update")
+        Assert.Contains("Password must be at least 6 characters.", admin.Text("ctl00_MainContent_lblErrors"))
+        Browser.SignedIn(name, "secret1")
+
+        Dim registered As String = NewName("r")
+        Dim r As Browser = Browser.SignedIn("admin", "Torroza1")
+        r.Open("/Account/Register.aspx")
+        r.Submit("UserName", registered, "Email", registered & "@example.com", "Password", "secret1", "ConfirmPassword", "secret1", "CreateUserButton", "Create User")
+        admin.Open("/Admin/Users.aspx?UserName=" & registered)
+        admin.Submit("drpRoles", "Field Engineer", "drpCompany", "1", "btnUpdate", "Update")
+        Assert.Equal("", admin.Text("ctl00_MainContent_lblErrors"))
+        admin.Open("/Admin/Users.aspx?UserName=" & registered)
+        Assert.Matches("<option selected=""selected"" value=""Field Engineer"">", admin.Html)
+    End Sub
+
+    'an administrator finds and opens the users of their own companies only; a name with "&" opens from its link
+    <Fact>
+    Public Sub AdministratorFindsAndOpensOnlyTheirCompanysUsers()
+        Dim super As Browser = Browser.SignedIn("admin", "Torroza1")
+        Dim outside As String = AddUser(super, "User", NewCompany(0))
+        Dim own As String = AddUser(super, "User", "1", NewName("Lee & Co "))
+        Dim b As Browser = Browser.SignedIn(AddUser(super, "Administrator", "1"), "secret1")
+        b.Open("/Admin/Users.aspx")
+        Dim link As String = Regex.Match(b.Inner("ctl00_MainContent_lblUsers"), "<a href=""([^""]*)"">" & Regex.Escape(WebUtility.HtmlEncode(own)) & "</a>").Groups(1).Value
+        b.Open("/Admin/" & WebUtility.HtmlDecode(link))
+        Assert.Equal(own, b.Text("ctl00_MainContent_lblUsername"))
+        b.Open("/Admin/Users.aspx")
+        b.Post(New Dictionary(Of String, String) From {{b.Field("txtSearchUsers"), outside}}, b.Field("LinkButton1"))
+        Assert.DoesNotContain(outside, b.Text("ctl00_MainContent_lblUsers"))
+        b.Open("/Admin/Users.aspx?UserName=" & outside)
+        Assert.NotEqual(outside, b.Text("ctl00_MainContent_lblUsername"))
     End Sub
 
     <Fact>
