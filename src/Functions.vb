@@ -95,6 +95,18 @@ Public Module Functions
     End Function
 #End Region
 
+    'whether the signed-in user may see the device: a Superuser any device, others those of their company and its child companies
+    Public Function MayViewHardware(ByVal HardwareID As String) As Boolean
+        Dim HardwareAdapter As New DataSet1TableAdapters.HardwareTableAdapter
+        Dim HardwareTable As DataSet1.HardwareDataTable
+        If HttpContext.Current.User.IsInRole("Superuser") Then
+            HardwareTable = HardwareAdapter.GetByHardwareID(HardwareID)
+        Else
+            HardwareTable = HardwareAdapter.GetByHardwareIDCompanyID(HardwareID, wProfile.GetProfile(HttpContext.Current.User.Identity.Name).ProfileInfo.CompanyID)
+        End If
+        Return HardwareTable.FindByHardwareID(HardwareID) IsNot Nothing
+    End Function
+
     'associates the Elastic IP address named in Web.config with the EC2 instance this site runs on
     Public Sub AssignElasticIP()
         Dim Settings As System.Collections.Specialized.NameValueCollection = System.Configuration.ConfigurationManager.AppSettings

@@ -26,15 +26,7 @@ Public Class RawData1
             Response.Redirect("/Account/Login.aspx")
         End If
 
-        'only a device that the user may see
-        Dim HardwareAdapter As New DataSet1TableAdapters.HardwareTableAdapter
-        Dim HardwareTable As New DataSet1.HardwareDataTable
-        If HttpContext.Current.User.IsInRole("Superuser") Then
-            HardwareTable = HardwareAdapter.GetByHardwareID(Request.QueryString("HardwareID"))
-        Else
-            HardwareTable = HardwareAdapter.GetByHardwareIDCompanyID(Request.QueryString("HardwareID"), wProfile.GetProfile(HttpContext.Current.User.Identity.Name).ProfileInfo.CompanyID)
-        End If
-        If HardwareTable.FindByHardwareID(Request.QueryString("HardwareID")) Is Nothing Then
+        If Functions.MayViewHardware(Request.QueryString("HardwareID")) = False Then
             Response.Redirect("/Hardware.aspx")
         End If
 
