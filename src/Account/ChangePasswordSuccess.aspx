@@ -1,4 +1,4 @@
-<%@ Page Title="Change Password" Language="VB" AutoEventWireup="false" CodeBehind="changePasswordSuccess.aspx.vb" Inherits="Torroza.ChangePasswordSuccess" %>
+<%@ Page Title="Change Password" Language="VB" AutoEventWireup="false" CodeBehind="ChangePasswordSuccess.aspx.vb" Inherits="Torroza.ChangePasswordSuccess" %>
 
 <asp:Content ID="HeaderContent" runat="server" ContentPlaceHolderID="HeadContent">
 </asp:Content>

@@ -1,4 +1,4 @@
-<%@ Page Title="Admin" Language="VB" AutoEventWireup="false" CodeBehind="_Default.aspx.vb" Inherits="Torroza._Default1" %>
+<%@ Page Title="Admin" Language="VB" AutoEventWireup="false" CodeBehind="Default.aspx.vb" Inherits="Torroza._Default1" %>
 
 <asp:Content ID="HeaderContent" runat="server" ContentPlaceHolderID="HeadContent">
 </asp:Content>
