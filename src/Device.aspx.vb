@@ -46,8 +46,8 @@ Public Class Device
                 pnlAdminTabs2.Visible = False
             End If
             lblRPM.Text = String.Format("{0:n0}", Convert.ToInt32(Hardware.PeakFreq) * 5) & " RPM"
-            lblTotalProd.Text = String.Format("{0:n2}", CDbl(Hardware.PM1 / 1000) + Hardware.Offset) & " KwHr"
-            lblMCProd.Text = String.Format("{0:n2}", CDbl(Hardware.PM1 / 1000)) & " KwHr"
+            lblTotalProd.Text = String.Format("{0:n2}", Hardware.PM1 / 1000 + Hardware.Offset) & " KwHr"
+            lblMCProd.Text = String.Format("{0:n2}", Hardware.PM1 / 1000) & " KwHr"
             lblOffset.Text = String.Format("{0:n2}", CDbl(Hardware.Offset)) & " KwHr"
             lblPwrGrn.Text = Hardware.PowerGen & "Kw"
             lblLastUpdate.Text = Hardware.LastUpdate
@@ -77,7 +77,7 @@ Public Class Device
             notestable2 = notesadapter2.GetByHardwareID(Hardware.HardwareID)
             GridView1.DataSource = notestable2
             GridView1.DataBind()
-            If Hardware.LastUpdate < DateTime.Now.AddMinutes(-15) Then
+            If Hardware.LastUpdate < DateTime.Now.AddMinutes(MinutesCheck) Then
                 lblLastUpdate.ForeColor = Color.Red
             End If
             If Hardware.Address1 = "" And Hardware.Address2 = "" And Hardware.Address3 = "" And Hardware.Town = "" And Hardware.County = "" And Hardware.Postcode = "" Then
@@ -123,9 +123,6 @@ Public Class Device
 
     End Sub
     Private Sub UpdateChart()
-        Dim ChartCode As String = ""
-        Dim StartDateValue As New DateTime
-        Dim EndDateValue As New DateTime
         Dim NumHours As Integer = 0
 
         If drpTimeFrame.SelectedValue = "Custom" Then
@@ -138,21 +135,21 @@ Public Class Device
 
             Else
             End If
-            Dim txtStartDate As New DateTime(Startdate.SelectedDate.Year, Startdate.SelectedDate.Month, Startdate.SelectedDate.Day, StartTime.Hour, StartTime.Minute, 0)
-            Dim txtEndDate As New DateTime(EndDate.SelectedDate.Year, EndDate.SelectedDate.Month, EndDate.SelectedDate.Day, EndTime.Hour, EndTime.Minute, 0)
-            Dim DateTimeSpan As TimeSpan = txtEndDate - txtStartDate
+            Dim StartDateValue As New DateTime(Startdate.SelectedDate.Year, Startdate.SelectedDate.Month, Startdate.SelectedDate.Day, StartTime.Hour, StartTime.Minute, 0)
+            Dim EndDateValue As New DateTime(EndDate.SelectedDate.Year, EndDate.SelectedDate.Month, EndDate.SelectedDate.Day, EndTime.Hour, EndTime.Minute, 0)
+            Dim DateTimeSpan As TimeSpan = EndDateValue - StartDateValue
             If DateTimeSpan.TotalHours > 24 Then
                 pnlDailyPower.Visible = True
             Else
                 pnlDailyPower.Visible = False
             End If
-            Dim Span As TimeSpan = txtEndDate - txtStartDate
+            Dim Span As TimeSpan = EndDateValue - StartDateValue
             If Span.TotalHours > (72) Then
 
             Else
 
             End If
-            txtDateParams.Value = "&Start=" & CDate(Startdate.SelectedDate).Year & "-" & CDate(Startdate.SelectedDate).Month & "-" & CDate(Startdate.SelectedDate).Day & "%20" & StartTime.Hour & ":" & StartTime.Minute & ":00" & "&End=" & CDate(EndDate.SelectedDate).Year & "-" & CDate(EndDate.SelectedDate).Month & "-" & CDate(EndDate.SelectedDate).Day & "%20" & EndTime.Hour & ":" & EndTime.Minute & ":00"
+            txtDateParams.Value = "&Start=" & Startdate.SelectedDate.Year & "-" & Startdate.SelectedDate.Month & "-" & Startdate.SelectedDate.Day & "%20" & StartTime.Hour & ":" & StartTime.Minute & ":00" & "&End=" & EndDate.SelectedDate.Year & "-" & EndDate.SelectedDate.Month & "-" & EndDate.SelectedDate.Day & "%20" & EndTime.Hour & ":" & EndTime.Minute & ":00"
             If Span.TotalHours > (72) Then
                 txtDateParams.Value += "&GroupHours=72"
             Else
@@ -162,13 +159,13 @@ Public Class Device
         Else
             pnlCustomDate.Visible = False
             NumHours = CInt(CDbl(drpTimeFrame.SelectedValue) * -1)
-            Dim txtStartDate As DateTime = DateTime.Now.AddHours(NumHours)
+            Dim StartDateValue As DateTime = DateTime.Now.AddHours(NumHours)
             If CDbl(drpTimeFrame.SelectedValue) > 24 Then
                 pnlDailyPower.Visible = True
             Else
                 pnlDailyPower.Visible = False
             End If
-            txtDateParams.Value = "&Start=" & txtStartDate.Year & "-" & txtStartDate.Month & "-" & txtStartDate.Day & "%20" & txtStartDate.Hour & ":" & txtStartDate.Minute & ":" & txtStartDate.Second & "&End=" & DateTime.Now.Year & "-" & DateTime.Now.Month & "-" & DateTime.Now.Day & "%20" & DateTime.Now.Hour & ":" & DateTime.Now.Minute & ":" & DateTime.Now.Second & ""
+            txtDateParams.Value = "&Start=" & StartDateValue.Year & "-" & StartDateValue.Month & "-" & StartDateValue.Day & "%20" & StartDateValue.Hour & ":" & StartDateValue.Minute & ":" & StartDateValue.Second & "&End=" & DateTime.Now.Year & "-" & DateTime.Now.Month & "-" & DateTime.Now.Day & "%20" & DateTime.Now.Hour & ":" & DateTime.Now.Minute & ":" & DateTime.Now.Second & ""
             txtDateParams.Value += "&GroupHours=" & drpTimeFrame.SelectedValue
         End If
     End Sub
