@@ -6,7 +6,6 @@ Public Class DataLayer
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim HWID As String
         Dim Start As String
-        Dim Running As Boolean = False
         Dim GroupType As String
         Dim GroupHours As Integer
         Dim End1 As String
@@ -52,7 +51,6 @@ Public Class DataLayer
                 Dim reader1 As SqlDataReader
                 reader1 = SQLcommand.ExecuteReader
                 Dim Response1 As String = ""
-                Dim NewString As String = ""
                 Dim Date1 As Int64
                 While reader1.Read
                     Date1 = reader1.GetValue(0).ToString

@@ -158,9 +158,6 @@ Public Class _Default
                     CMD.Connection = DBC2
                     DBC2.Open()
                     Dim results As SqlDataReader = CMD.ExecuteReader()
-                    Dim tmp3, basevalue As String
-                    tmp3 = ""
-                    basevalue = ""
 
                     While results.Read
                         row.Cells(8).Text = results.GetValue(0).ToString
@@ -423,7 +420,7 @@ Public Class _Default
 
         For Each hd In Totals
 
-            lblOverview.Text = "<table width=""90%"" align=""center""><tr><td align=""center""><strong>Total Turbines: " & hd.TotalCount & "</strong></td><td align=""center""><strong>Current Power Generation: " & Math.Round(CDec(hd.PowerGen), 1) & "Kw</strong></td><td align=""center""><strong>Total Power Generated: " & String.Format("{0:n2}", (hd.PM1 / 1000)) & " KwHr</strong></td></tr></table>"
+            lblOverview.Text = "<table width=""90%"" align=""center""><tr><td align=""center""><strong>Total Turbines: " & hd.TotalCount & "</strong></td><td align=""center""><strong>Current Power Generation: " & Math.Round(hd.PowerGen, 1) & "Kw</strong></td><td align=""center""><strong>Total Power Generated: " & String.Format("{0:n2}", (hd.PM1 / 1000)) & " KwHr</strong></td></tr></table>"
 
         Next
 

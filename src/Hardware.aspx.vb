@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 Imports System.Data.SqlTypes
 Imports System.Data
 Imports System.Drawing
-Imports TimePicker
+Imports MKB.TimePicker
 
 Public Class Hardware
     Inherits System.Web.UI.Page
@@ -123,8 +123,6 @@ Public Class Hardware
                     cmd.Connection = HDBConnection
                     HDBConnection.Open()
                     sqlReader = cmd.ExecuteReader()
-                    Dim CMBCaptionYear As String = ""
-                    Dim CMBValueYear As String = ""
 
                     Do While sqlReader.Read
                         row.Cells(8).Text = sqlReader.GetValue(0).ToString
@@ -351,8 +349,6 @@ Public Class Hardware
                     cmd.Connection = HDBConnection
                     HDBConnection.Open()
                     sqlReader = cmd.ExecuteReader()
-                    Dim CMBCaptionYear As String = ""
-                    Dim CMBValueYear As String = ""
 
                     Do While sqlReader.Read
                         row.Cells(8).Text = sqlReader.GetValue(0).ToString
