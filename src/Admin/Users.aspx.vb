@@ -36,7 +36,7 @@ Public Class Users
             Dim tbl As New DataSet1TableAdapters.CompanyTableAdapter
             Dim CompanyDetails As New DataSet1.CompanyDataTable
 
-            If HttpContext.Current.User.IsInRole("SuperUser") Then
+            If HttpContext.Current.User.IsInRole("Superuser") Then
 
                 CompanyDetails = tbl.GetData
 
