@@ -143,17 +143,16 @@ Public Class Device
             Else
                 pnlDailyPower.Visible = False
             End If
-            Dim Span As TimeSpan = EndDateValue - StartDateValue
-            If Span.TotalHours > (72) Then
+            If DateTimeSpan.TotalHours > (72) Then
 
             Else
 
             End If
             txtDateParams.Value = "&Start=" & Startdate.SelectedDate.Year & "-" & Startdate.SelectedDate.Month & "-" & Startdate.SelectedDate.Day & "%20" & StartTime.Hour & ":" & StartTime.Minute & ":00" & "&End=" & EndDate.SelectedDate.Year & "-" & EndDate.SelectedDate.Month & "-" & EndDate.SelectedDate.Day & "%20" & EndTime.Hour & ":" & EndTime.Minute & ":00"
-            If Span.TotalHours > (72) Then
+            If DateTimeSpan.TotalHours > (72) Then
                 txtDateParams.Value += "&GroupHours=72"
             Else
-                txtDateParams.Value += "&GroupHours=" & CStr(Span.TotalHours)
+                txtDateParams.Value += "&GroupHours=" & CStr(DateTimeSpan.TotalHours)
             End If
 
         Else
